@@ -6,7 +6,8 @@
  *
  * For SPI_SETDESKWALLPAPER (20) it resolves the Windows path lpvParam: the drive letter maps to the
  * folder in USER32_DRIVE_ROOT ("/" by default), and each part of the path is matched without
- * regard to case, as Windows does. When no such file is there it returns 0 and changes nothing.
+ * regard to case, as Windows does; ".." never leaves that folder. When no such file is there it
+ * returns 0 and changes nothing.
  * Otherwise that bitmap is the wallpaper: with SPIF_UPDATEINIFILE (1) the resolved path is written
  * to the file in USER32_PROFILE (default $HOME/.user32-profile), which stands for the user
  * profile, and it returns nonzero. Any other action returns 0.
@@ -49,6 +50,7 @@ int SystemParametersInfoA(unsigned int uiAction, unsigned int uiParam, const cha
     char rest[PATH_MAX];
     const char *root = getenv("USER32_DRIVE_ROOT");
     char *part;
+    size_t rootlen;
     struct stat st;
     (void)uiParam;
 
@@ -58,9 +60,15 @@ int SystemParametersInfoA(unsigned int uiAction, unsigned int uiParam, const cha
         pvParam += 2;
     snprintf(resolved, sizeof resolved, "%s", root != NULL && root[0] != '\0' ? root : "/");
     snprintf(rest, sizeof rest, "%s", pvParam);
-    for (part = strtok(rest, "\\/"); part != NULL; part = strtok(NULL, "\\/"))
-        if (!find_part(resolved, part))
+    rootlen = strlen(resolved);
+    for (part = strtok(rest, "\\/"); part != NULL; part = strtok(NULL, "\\/")) {
+        /* As on Windows, "." stays put and ".." goes up one folder but never above the drive. */
+        if (strcmp(part, "..") == 0 && strlen(resolved) > rootlen) {
+            char *slash = strrchr(resolved, '/');
+            slash[slash == resolved] = '\0';
+        } else if (strcmp(part, ".") != 0 && strcmp(part, "..") != 0 && !find_part(resolved, part))
             return 0;
+    }
     if (stat(resolved, &st) != 0 || !S_ISREG(st.st_mode))
         return 0;
 
