@@ -5,6 +5,6 @@
 # by appending it to $IEXPLORE_LOG (default $HOME/iexplore.log), and prints it.
 log="${IEXPLORE_LOG:-$HOME/iexplore.log}"
 for address in "$@"; do
-    echo "$address" >> "$log"
-    echo "$address"
+    printf '%s\n' "$address" >> "$log"
+    printf '%s\n' "$address"
 done
