@@ -12,10 +12,10 @@ Public Class frmFavoritesShortcuts
   ''' </summary>
   Public Sub CreateShortcut(ByVal Title As String, ByVal URL As String)
     Dim sw As StreamWriter
-    Dim str As String
+    Dim FavoritesPath As String
     Dim FileName As String
 
-    str = Environment.GetFolderPath(Environment.SpecialFolder.Favorites)
+    FavoritesPath = Environment.GetFolderPath(Environment.SpecialFolder.Favorites)
     FileName = Title
     ' A Nothing title skips the replacement loop.
     If FileName IsNot Nothing Then
@@ -28,7 +28,7 @@ Public Class frmFavoritesShortcuts
     End If
     ' The ".url" extension is what makes Explorer and Internet Explorer treat the file as an
     ' Internet shortcut.
-    sw = File.CreateText(str + "\" + FileName + ".url")
+    sw = File.CreateText(FavoritesPath + "\" + FileName + ".url")
     ' The [InternetShortcut] section header must come before the URL= line, or the URL key is not
     ' read.
     sw.WriteLine("[InternetShortcut]")
